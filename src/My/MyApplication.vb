@@ -12,7 +12,7 @@ Namespace My
         Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
 
             strLogFileLocation = My.Computer.FileSystem.SpecialDirectories.MyDocuments
-            strLogFileName = "mvci-system-check-log.txt"
+            strLogFileName = "mvci-sw-system-check-log.txt"
             ' The path is built from the Documents folder, so each Windows user has a separate
             ' log.
             strLogFileFullyQualified = strLogFileLocation & "\" & strLogFileName
