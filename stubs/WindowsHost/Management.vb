@@ -42,7 +42,8 @@ Namespace System.Management
                         instances.Add(current)
                     End If
                 ElseIf current IsNot Nothing AndAlso line.Contains("=") Then
-                    current.Properties(line.Substring(0, line.IndexOf("="c)).Trim()) = line.Substring(line.IndexOf("="c) + 1).Trim()
+                    Dim equals As Integer = line.IndexOf("="c)
+                    current.Properties(line.Substring(0, equals).Trim()) = line.Substring(equals + 1).Trim()
                 End If
             Next
 
