@@ -265,13 +265,13 @@ Public Class MainForm
         For Each objItem As ManagementObject In objWMIService.Get()
             strOS = objItem.Item("caption").ToString
             strOSVersion = objItem.Item("version").ToString
-            strOSVersionShort = strOSVersion.Substring(0, 1)
+            strOSVersionShort = strOSVersion.Split("."c)(0)
             lblWinOS.Text = strOS
             lblWinVer.Text = strOSVersion
-            ' Only the first character of the version string is compared, and as text rather than
-            ' as a number. "5.1.2600" gives "5" and "6.1.7601" gives "6". The same one-character
-            ' value later chooses which product checks run.
-            If strOSVersionShort < "5" Then
+            ' Only the major version, the part before the first ".", is compared, and as a number.
+            ' "5.1.2600" gives "5", "6.1.7601" gives "6" and "10.0.19045" gives "10". The same value
+            ' later chooses which product checks run.
+            If Val(strOSVersionShort) < 5 Then
                 'handle the case in which a user's computer has an OS that is not compatible with Ixdalin M-VCI (win2k or below)
                 strOSCheck = "Warning"
                 lblWinVerStat.ForeColor = Color.Red
@@ -316,10 +316,10 @@ Public Class MainForm
         GetWinFirewall(strOSVersionShort)
         ProgressBar1.Value = 90
 
-        ' A version starting with "5" uses the AVProductXP lookup and lists antivirus products
-        ' only. The anti-spyware and firewall tables are filled only when the first character is
-        ' greater than "5". If the OS query returns no rows the value stays empty and none of
-        ' these product sections runs.
+        ' Major version 5 uses the AVProductXP lookup and lists antivirus products only. The
+        ' anti-spyware and firewall tables are filled only when the major version is greater than
+        ' 5. If the OS query returns no rows the value stays empty and none of these product
+        ' sections runs.
         If strOSVersionShort = "5" Then
             Dim AVProducts As IList(Of AVProductXP)
             Dim LocalAVProdXP As AVProductXP = New AVProductXP()
@@ -395,9 +395,8 @@ Public Class MainForm
                 i += 1
             Next
         End If
-        ' This and the two sections below need strOSVersionShort to sort after "5" as text, for
-        ' example "6".
-        If strOSVersionShort > "5" Then
+        ' This and the two sections below need a major version above 5, for example "6" or "10".
+        If Val(strOSVersionShort) > 5 Then
             Dim AVProductsWin7 As IList(Of AVProductWin7)
             Dim LocalAVProdWin7 As AVProductWin7 = New AVProductWin7()
             AVProductsWin7 = AVProductWin7.GetAVProductsWin7()
@@ -465,7 +464,7 @@ Public Class MainForm
         End If
 
         'detect and display sw products:
-        If strOSVersionShort > "5" Then
+        If Val(strOSVersionShort) > 5 Then
             Dim SWProductsWin7 As IList(Of SWProductWin7)
             Dim LocalSWProdWin7 As SWProductWin7 = New SWProductWin7()
             SWProductsWin7 = SWProductWin7.GetSWProductsWin7()
@@ -531,7 +530,7 @@ Public Class MainForm
         End If
 
         'detect and display firewall products:
-        If strOSVersionShort > "5" Then
+        If Val(strOSVersionShort) > 5 Then
             Dim FWProductsWin7 As IList(Of FWProductWin7)
             Dim LocalFWProdWin7 As FWProductWin7 = New FWProductWin7()
             FWProductsWin7 = FWProductWin7.GetFWProductsWin7()

@@ -22,6 +22,10 @@ Public Class RuleTests
         Assert.Equal({"New Antivirus", "New Antispyware", "New Firewall"}, {Shown(form, "lblAVName1"), Shown(form, "lblSWName1"), Shown(form, "lblFWName1")})
         Assert.Equal("OK", Shown(form, "lblWinOSStat"))
 
+        UseMachine(PassingMachine.Replace("Version=6.1.7601", "Version=10.0.19045") & SecurityCenterProducts)
+        form = ShowMainForm()
+        Assert.Equal({"OK", "New Antivirus", "New Antispyware", "New Firewall"}, {Shown(form, "lblWinOSStat"), Shown(form, "lblAVName1"), Shown(form, "lblSWName1"), Shown(form, "lblFWName1")})
+
         UseMachine(PassingMachine.Replace("Version=6.1.7601", "Version=4.0.1381") & SecurityCenterProducts)
         form = ShowMainForm()
         Assert.Equal({"Warning", "Operating System not supported.", "Operating System version not supported."}, {Shown(form, "lblWinVerStat"), Shown(form, "lblWinOSDetails"), Shown(form, "lblOSVerInadequate")})
