@@ -866,15 +866,15 @@ Public Class MainForm
         Dim strDetails As String
         Dim strCheck As String = "--"
         Dim bUserCheck As Boolean = False
-        'first, we check for an administrators group.
+        'first, we read the local groups, then check that the user is in the administrators role.
         For Each objItem As ManagementObject In objWMIService.Get()
             ' Once "Administrators" has been read, later rows are skipped, so strUser keeps that
             ' name.
             If strUser <> "Administrators" Then
                 strUser = objItem.Item("Name").ToString
-                If strUser = "Administrators" Then
-                    'This code assumes that the user is running an app as an administrator if the system returns
-                    'a local group called "Administrators".
+                If My.User.IsInRole(Microsoft.VisualBasic.ApplicationServices.BuiltInRole.Administrator) Then
+                    'The role is the built-in Administrators group, known by its identity and not by
+                    'its name, so this holds on Windows in any language and only for its members.
                     bUserCheck = True
                     strAdmin = "Yes"
                     strCheck = "OK"

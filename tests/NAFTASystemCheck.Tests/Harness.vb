@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Reflection
+Imports System.Security.Principal
 Imports Microsoft.Win32
 
 ' The tests share one machine, registry, log and display, so they run one at a time.
@@ -27,6 +28,8 @@ Public MustInherit Class ProgramTest
     Protected Shared ReadOnly LogFile As String = Path.Combine(System.Environment.GetFolderPath(System.Environment.SpecialFolder.MyDocuments), "mvci-sw-system-check-log.txt")
 
     Protected Sub New()
+        ' The user's principal, as My.Application sets it at start (AuthenticationMode.Windows).
+        Threading.Thread.CurrentPrincipal = New WindowsPrincipal(WindowsIdentity.GetCurrent())
         UseMachine(PassingMachine)
         System.Environment.SetEnvironmentVariable("ProgramFiles", "C:\Program Files")
         SetRegistry(UacKey, "EnableLUA", Nothing)

@@ -1,3 +1,5 @@
+Imports System.Security.Principal
+
 ''' <summary>The rules that the system check rests on, related cases together.</summary>
 Public Class RuleTests
     Inherits ProgramTest
@@ -57,18 +59,23 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub AdminAccountNeedsTheAdministratorsGroup()
+    Public Sub AdminAccountNeedsTheAdministratorsRole()
         Dim form As MainForm = ShowMainForm()
         Assert.Equal({"Yes", "OK"}, {Shown(form, "lblAdminUser"), Shown(form, "lblAdminUserStat")})
 
-        UseMachine(PassingMachine.Replace("Name=Administrators", "Name=Guests"))
+        UseMachine(PassingMachine.Replace("Name=Administrators", "Name=Administratoren"))
         form = ShowMainForm()
-        Assert.Equal({"No", "Warning", "Administrator account required for installation."}, {Shown(form, "lblAdminUser"), Shown(form, "lblAdminUserStat"), Shown(form, "lblAdminUserDetails")})
+        Assert.Equal({"Yes", "OK"}, {Shown(form, "lblAdminUser"), Shown(form, "lblAdminUserStat")})
 
         UseMachine(PassingMachine.Replace("[root\cimv2:Win32_Group]", "[root\cimv2:Win32_UserAccount]"))
         form = ShowMainForm()
         Assert.Equal({"--", "--"}, {Shown(form, "lblAdminUser"), Shown(form, "lblAdminUserStat")})
         Assert.Equal(0, form.iWarningCountCurrent)
+
+        Threading.Thread.CurrentPrincipal = New WindowsPrincipal(New WindowsIdentity("nobody"))
+        UseMachine(PassingMachine)
+        form = ShowMainForm()
+        Assert.Equal({"No", "Warning", "Administrator account required for installation."}, {Shown(form, "lblAdminUser"), Shown(form, "lblAdminUserStat"), Shown(form, "lblAdminUserDetails")})
     End Sub
 
     <Fact>
