@@ -242,6 +242,7 @@ Public Class MainForm
         If bPassFail = True Then
             MessageBox.Show("Please insert ESI 2.0 DVD #1 to continue installation.")
             Me.Close()
+            Exit Sub
         End If
 
         'with each clicking of the button, reinitialize pass/fail
@@ -387,7 +388,7 @@ Public Class MainForm
                         If bFirstRun Then AddProduct(LocalAVProdXP.AntiVirusProduct, True, True)
                     Else
                         lblAVStatus3.ForeColor = Color.Green
-                        lblAVInfo3.Text = "--"
+                        lblAVInfo3.Text = ""
                         UpdateProductList(LocalAVProdXP.AntiVirusProduct)
                     End If
                     sw.WriteLine("Anti Virus Product 3: " & LocalAVProdXP.Status)
