@@ -71,31 +71,30 @@ Public Class SWProductWin7
 
         Dim PCname As String = "."
         Dim NamespacePath As String = "winmgmts:\\" & PCname & "\root\SecurityCenter2"
-        Dim objWMIService As Object = Nothing
-        objWMIService = GetObject(NamespacePath)
-        Dim Pdtstate As String
-        Dim AVWmi_AVobjSoftware As Object
-        Dim AntiSpywareObject As Object
+        Dim objWMIService As Object = GetObject(NamespacePath)
+        Dim strProductState As String
+        Dim objSWProductWin7Entry As Object
+        Dim colObjects As Object
         Dim SWProduct As SWProductWin7 = Nothing
 
-        AntiSpywareObject = objWMIService.ExecQuery("Select * from AntiSpywareProduct")
+        colObjects = objWMIService.ExecQuery("Select * from AntiSpywareProduct")
         Dim ProductList As New List(Of SWProductWin7)
-        For Each AVWmi_AVobjSoftware In AntiSpywareObject
+        For Each objSWProductWin7Entry In colObjects
             Try
                 SWProduct = New SWProductWin7
                 With SWProduct
                     ' A DBNull display name is stored as the string "0".
-                    .mdisplayName = IIf(IsDBNull(AVWmi_AVobjSoftware.displayName), 0, AVWmi_AVobjSoftware.displayName)
-                    .mproductState = IIf(IsDBNull(AVWmi_AVobjSoftware.productState), 0, AVWmi_AVobjSoftware.productState)
+                    .mdisplayName = IIf(IsDBNull(objSWProductWin7Entry.displayName), 0, objSWProductWin7Entry.displayName)
+                    .mproductState = IIf(IsDBNull(objSWProductWin7Entry.productState), 0, objSWProductWin7Entry.productState)
                     ' Example: productState 397568 is hex "61100", whose 2nd and 3rd digits "11"
                     ' mean Enabled; 393472 is "60100", giving "01" and Disabled. Digits are
                     ' counted from the left, so the pair read depends on the hex string's length.
-                    Pdtstate = Hex(AVWmi_AVobjSoftware.productState)
-                    If (Mid(Pdtstate, 2, 2) = "10") Or (Mid(Pdtstate, 2, 2) = "11") Then
+                    strProductState = Hex(objSWProductWin7Entry.productState)
+                    If (Mid(strProductState, 2, 2) = "10") Or (Mid(strProductState, 2, 2) = "11") Then
                         .Result = "Enabled"
                         .Status = "Warning"
                         .Info = "Please disable Anti Spyware products"
-                    ElseIf (Mid(Pdtstate, 2, 2) = "00") Or (Mid(Pdtstate, 2, 2) = "01") Then
+                    ElseIf (Mid(strProductState, 2, 2) = "00") Or (Mid(strProductState, 2, 2) = "01") Then
                         .Result = "Disabled"
                         .Status = "OK"
                         .Info = "--"
