@@ -24,10 +24,7 @@ Public Class MainForm
     Public dRunDate As Date 'holds date and time this application is run
     Public strLogFileLocation As String 'holds path to output log file (My Documents folder)
     Public strLogFileName As String 'holds location for output log file
-    ''' <summary>
-    ''' Declared without an As clause, so its type is Object.
-    ''' </summary>
-    Public strLogFileFullyQualified 'holds fully qualified path + log file name
+    Public strLogFileFullyQualified As String 'holds fully qualified path + log file name
     ''' <summary>
     ''' 10 is only the initial capacity; the list grows as products are added.
     ''' </summary>
@@ -51,7 +48,7 @@ Public Class MainForm
         ' tab-indented and ends with a line break, and the result stays empty when no entry is
         ' marked.
         strDisabledProdList = ""
-        For Each prod As Object In ProductList
+        For Each prod As DisabledProduct In ProductList
             If prod.UserDisabled Then strDisabledProdList = strDisabledProdList & vbTab & prod.ProductName & vbNewLine
         Next
     End Sub
@@ -61,9 +58,7 @@ Public Class MainForm
         ' The count is rebuilt from zero over the whole list on every call, so it always equals
         ' the number of entries marked UserDisabled, whatever name was passed.
         iDisabledProducts = 0
-        ' Members are reached late-bound through Object, which compiles only with Option Strict
-        ' Off.
-        For Each prod As Object In ProductList
+        For Each prod As DisabledProduct In ProductList
             ' Matching is by exact name, and every entry with that name is marked. A name not in
             ' the list changes nothing but the recount. An entry gets marked when a product that
             ' warned on the first run later passes, which is read as the user having disabled it.
@@ -262,7 +257,7 @@ Public Class MainForm
         Dim strOS As String = ""
         Dim strOSVersion As String = ""
         Dim strOSVersionShort As String = ""
-        Dim strOSCheck As Object
+        Dim strOSCheck As String
         For Each objItem As ManagementObject In objWMIService.Get()
             strOS = objItem.Item("caption").ToString
             strOSVersion = objItem.Item("version").ToString
@@ -323,7 +318,7 @@ Public Class MainForm
         ' sections runs.
         If strOSVersionShort = "5" Then
             Dim AVProducts As IList(Of AVProductXP)
-            Dim LocalAVProdXP As AVProductXP = New AVProductXP()
+            Dim LocalAVProdXP As AVProductXP
             AVProducts = AVProductXP.GetAVProducts()
             Dim i As Integer = 0
             'detect and display av products:
@@ -399,7 +394,7 @@ Public Class MainForm
         ' This and the two sections below need a major version above 5, for example "6" or "10".
         If Val(strOSVersionShort) > 5 Then
             Dim AVProductsWin7 As IList(Of AVProductWin7)
-            Dim LocalAVProdWin7 As AVProductWin7 = New AVProductWin7()
+            Dim LocalAVProdWin7 As AVProductWin7
             AVProductsWin7 = AVProductWin7.GetAVProductsWin7()
             Dim j As Integer = 0
             'detect and display av products:
@@ -467,7 +462,7 @@ Public Class MainForm
         'detect and display sw products:
         If Val(strOSVersionShort) > 5 Then
             Dim SWProductsWin7 As IList(Of SWProductWin7)
-            Dim LocalSWProdWin7 As SWProductWin7 = New SWProductWin7()
+            Dim LocalSWProdWin7 As SWProductWin7
             SWProductsWin7 = SWProductWin7.GetSWProductsWin7()
             Dim k As Integer = 0
             For Each LocalSWProdWin7 In SWProductsWin7
@@ -533,7 +528,7 @@ Public Class MainForm
         'detect and display firewall products:
         If Val(strOSVersionShort) > 5 Then
             Dim FWProductsWin7 As IList(Of FWProductWin7)
-            Dim LocalFWProdWin7 As FWProductWin7 = New FWProductWin7()
+            Dim LocalFWProdWin7 As FWProductWin7
             FWProductsWin7 = FWProductWin7.GetFWProductsWin7()
             Dim l As Integer = 0
             For Each LocalFWProdWin7 In FWProductsWin7
@@ -599,17 +594,13 @@ Public Class MainForm
         ProgressBar1.Value = 100
         If bPassFail = False Then
             lblResultSummary.ForeColor = Color.Red
-            Dim msgSummary As New System.Text.StringBuilder
-            msgSummary = msgSummary.Append(iWarningCountCurrent & " System warnings identified. Please address and re-run System Check.")
-            lblResultSummary.Text = msgSummary.ToString
+            lblResultSummary.Text = iWarningCountCurrent & " System warnings identified. Please address and re-run System Check."
             ' The same Button1 handler serves the run, re-run and finish steps. The "&" gives the
             ' button an Alt-key mnemonic.
             Button1.Text = "&Re-Run"
         Else
             lblResultSummary.ForeColor = Color.Green
-            Dim msgSummary As New System.Text.StringBuilder
-            msgSummary = msgSummary.Append("System Check Successful! You may proceed with ESI 2.0 Installation.")
-            lblResultSummary.Text = msgSummary.ToString
+            lblResultSummary.Text = "System Check Successful! You may proceed with ESI 2.0 Installation."
             Button1.Text = "&Finish"
             ' With Button2 hidden after a pass, Button1 ("Finish") is the only way on.
             Button2.Hide()
@@ -717,7 +708,7 @@ Public Class MainForm
                 'assign results to appropriate object on form
                 Label6.Text = "Hard Drive Free Space:"
                 ' The "Fixed" format shows two decimals, so 50 shows as "50.00 GBs".
-                lblFreeSpace.Text = Format((dGigsFree), "FIXED") & " GBs"
+                lblFreeSpace.Text = Format(dGigsFree, "FIXED") & " GBs"
                 lblFreeSpaceStat.Text = strCheck
             End If
         Next
@@ -760,7 +751,7 @@ Public Class MainForm
             End If
             'assign results to appropriate object on form
             Label7.Text = "Memory (RAM):"
-            lblRAM.Text = Format((dGigsRAM), "FIXED") & " GBs"
+            lblRAM.Text = Format(dGigsRAM, "FIXED") & " GBs"
             lblRAMStat.Text = strCheck
         Next
         'write result to log file:
@@ -770,8 +761,6 @@ Public Class MainForm
     'Get Processor information
     Private Sub GetProcessor()
         Dim objWMIService As New ManagementObjectSearcher("SELECT * FROM Win32_Processor")
-        Dim colItems As ManagementObjectCollection = objWMIService.Get()
-        Dim intProcItems As Integer = colItems.Count 's/b set to 1 for single core proc
         Dim strProcSpeed As String = "none"
         Dim strCheck As String
         Dim uProcSpeed As UInt32
@@ -807,7 +796,7 @@ Public Class MainForm
             End If
             'assign results to appropriate object on form
             Label8.Text = "Processor Speed:"
-            lblProcSpeed.Text = Format((dGHz), "FIXED") & " GHz"
+            lblProcSpeed.Text = Format(dGHz, "FIXED") & " GHz"
             lblProcSpeedStat.Text = strCheck
         Next
         'write result to log file:
@@ -824,8 +813,6 @@ Public Class MainForm
         lblVidResDetails.Text = "--"
         lblVidResInfo.Text = ""
 
-        Dim colItems As ManagementObjectCollection = objWMIService.Get()
-        Dim intVCItems As Integer = colItems.Count
         ' Each qualifying controller may add a warning; the last one's values stay on screen and
         ' in the log.
         For Each objItem As ManagementObject In objWMIService.Get()
@@ -1030,47 +1017,47 @@ Public Class MainForm
     End Sub
 
     Private Sub lblFreeSpaceInfo_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblFreeSpaceInfo.LinkClicked
-        Dim strPopupContent As String = My.Resources.Resources.INFO_FREESPACE.ToString
+        Dim strPopupContent As String = My.Resources.Resources.INFO_FREESPACE
         DisplayInfoContent(strPopupContent)
     End Sub
 
     Private Sub lblRAMinfo_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblRAMinfo.LinkClicked
-        Dim strPopupContent As String = My.Resources.Resources.INFO_RAM.ToString
+        Dim strPopupContent As String = My.Resources.Resources.INFO_RAM
         DisplayInfoContent(strPopupContent)
     End Sub
 
     Private Sub lblProcInfo_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblProcInfo.LinkClicked
-        Dim strPopupContent As String = My.Resources.Resources.INFO_PROCESSOR.ToString
+        Dim strPopupContent As String = My.Resources.Resources.INFO_PROCESSOR
         DisplayInfoContent(strPopupContent)
     End Sub
 
     Private Sub lblVidResInfo_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblVidResInfo.LinkClicked
-        Dim strPopupContent As String = My.Resources.Resources.INFO_VIDRES.ToString
+        Dim strPopupContent As String = My.Resources.Resources.INFO_VIDRES
         DisplayInfoContent(strPopupContent)
     End Sub
 
     Private Sub lblAdminUserInfo_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblAdminUserInfo.LinkClicked
-        Dim strPopupContent As String = My.Resources.Resources.INFO_ADMINUSER.ToString
+        Dim strPopupContent As String = My.Resources.Resources.INFO_ADMINUSER
         DisplayInfoContent(strPopupContent)
     End Sub
 
     Private Sub lblUACInfo_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblUACInfo.LinkClicked
-        Dim strPopupContent As String = My.Resources.Resources.INFO_UAC.ToString
+        Dim strPopupContent As String = My.Resources.Resources.INFO_UAC
         DisplayInfoContent(strPopupContent)
     End Sub
 
     Private Sub lblGroupInfo_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblDomainInfo.LinkClicked
-        Dim strPopupContent As String = My.Resources.Resources.INFO_DOMAINSGROUPS.ToString
+        Dim strPopupContent As String = My.Resources.Resources.INFO_DOMAINSGROUPS
         DisplayInfoContent(strPopupContent)
     End Sub
 
     Private Sub lblFirewallInfo_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblFirewallInfo.LinkClicked
-        Dim strPopupContent As String = My.Resources.Resources.INFO_FIREWALL.ToString
+        Dim strPopupContent As String = My.Resources.Resources.INFO_FIREWALL
         DisplayInfoContent(strPopupContent)
     End Sub
 
     Private Sub lblAVInfo1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblAVInfo1.LinkClicked
-        Dim strPopupContent As String = My.Resources.Resources.INFO_ANTIVIRUS.ToString
+        Dim strPopupContent As String = My.Resources.Resources.INFO_ANTIVIRUS
         ' The resource text holds the placeholder "AVPROD", which is replaced by the product name
         ' stored for this row by the last run that filled it.
         strPopupContent = strPopupContent.Replace("AVPROD", strAVProduct1)
@@ -1078,19 +1065,19 @@ Public Class MainForm
     End Sub
 
     Private Sub lblAVInfo2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblAVInfo2.LinkClicked
-        Dim strPopupContent As String = My.Resources.Resources.INFO_ANTIVIRUS.ToString
+        Dim strPopupContent As String = My.Resources.Resources.INFO_ANTIVIRUS
         strPopupContent = strPopupContent.Replace("AVPROD", strAVProduct2)
         DisplayInfoContent(strPopupContent)
     End Sub
 
     Private Sub lblAVInfo3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblAVInfo3.LinkClicked
-        Dim strPopupContent As String = My.Resources.Resources.INFO_ANTIVIRUS.ToString
+        Dim strPopupContent As String = My.Resources.Resources.INFO_ANTIVIRUS
         strPopupContent = strPopupContent.Replace("AVPROD", strAVProduct3)
         DisplayInfoContent(strPopupContent)
     End Sub
 
     Private Sub lblSWInfo1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblSWInfo1.LinkClicked
-        Dim strPopupContent As String = My.Resources.Resources.INFO_ANTISPYWARE.ToString
+        Dim strPopupContent As String = My.Resources.Resources.INFO_ANTISPYWARE
         ' The resource text holds the placeholder "ASPROD", which is replaced by the name stored
         ' for this row.
         strPopupContent = strPopupContent.Replace("ASPROD", strSWProduct1)
@@ -1098,40 +1085,40 @@ Public Class MainForm
     End Sub
 
     Private Sub lblSWInfo2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblSWInfo2.LinkClicked
-        Dim strPopupContent As String = My.Resources.Resources.INFO_ANTISPYWARE.ToString
+        Dim strPopupContent As String = My.Resources.Resources.INFO_ANTISPYWARE
         strPopupContent = strPopupContent.Replace("ASPROD", strSWProduct2)
         DisplayInfoContent(strPopupContent)
     End Sub
 
     Private Sub lblSWInfo3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblSWInfo3.LinkClicked
-        Dim strPopupContent As String = My.Resources.Resources.INFO_ANTISPYWARE.ToString
+        Dim strPopupContent As String = My.Resources.Resources.INFO_ANTISPYWARE
         strPopupContent = strPopupContent.Replace("ASPROD", strSWProduct3)
         DisplayInfoContent(strPopupContent)
     End Sub
 
     Private Sub lblFWInfo1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblFWInfo1.LinkClicked
         ' No placeholder is replaced, so all three firewall rows show the same text.
-        Dim strPopupContent As String = My.Resources.Resources.INFO_3RDFIREWALL.ToString
+        Dim strPopupContent As String = My.Resources.Resources.INFO_3RDFIREWALL
         DisplayInfoContent(strPopupContent)
     End Sub
 
     Private Sub lblFWInfo2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblFWInfo2.LinkClicked
-        Dim strPopupContent As String = My.Resources.Resources.INFO_3RDFIREWALL.ToString
+        Dim strPopupContent As String = My.Resources.Resources.INFO_3RDFIREWALL
         DisplayInfoContent(strPopupContent)
     End Sub
 
     Private Sub lblFWInfo3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblFWInfo3.LinkClicked
-        Dim strPopupContent As String = My.Resources.Resources.INFO_3RDFIREWALL.ToString
+        Dim strPopupContent As String = My.Resources.Resources.INFO_3RDFIREWALL
         DisplayInfoContent(strPopupContent)
     End Sub
 
     Private Sub lblOSInfo_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblOSInfo.LinkClicked
-        Dim strPopupContent As String = My.Resources.Resources.INFO_OS.ToString
+        Dim strPopupContent As String = My.Resources.Resources.INFO_OS
         DisplayInfoContent(strPopupContent)
     End Sub
 
     Private Sub lblOSVersionInfo_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblOSVersionInfo.LinkClicked
-        Dim strPopupContent As String = My.Resources.Resources.INFO_OSVERSION.ToString
+        Dim strPopupContent As String = My.Resources.Resources.INFO_OSVERSION
         DisplayInfoContent(strPopupContent)
     End Sub
 End Class

@@ -3,7 +3,7 @@ Namespace My
     Partial Friend Class MyApplication
         Public strLogFileLocation As String
         Public strLogFileName As String
-        Public strLogFileFullyQualified
+        Public strLogFileFullyQualified As String
 
         ''' <summary>
         ''' Each run starts by removing the previous run's log, so the log only ever reflects the
