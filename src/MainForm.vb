@@ -1046,7 +1046,7 @@ Public Class MainForm
         DisplayInfoContent(strPopupContent)
     End Sub
 
-    Private Sub lblGroupInfo_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblDomainInfo.LinkClicked
+    Private Sub lblDomainInfo_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblDomainInfo.LinkClicked
         Dim strPopupContent As String = My.Resources.Resources.INFO_DOMAINSGROUPS
         DisplayInfoContent(strPopupContent)
     End Sub
